@@ -78,16 +78,16 @@ Public Class Form1
 
         ret = Target.UnLoadApp()
 
+        ' Setting Value raises ValueChanged, which writes "0" into Label9, so the bars are reset
+        ' before the gains are emptied.
+        HScrollBar1.Value = 0
+        HScrollBar2.Value = 0
+
         Label2.Text = "loader"
         Label4.Text = ""
         Label6.Text = ""
         Label9.Text = ""
         Label10.Text = ""
-
-        ' Setting Value raises ValueChanged, which writes "0" into Label9 unless the bar was
-        ' already 0.
-        HScrollBar1.Value = 0
-        HScrollBar2.Value = 0
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
