@@ -51,7 +51,7 @@ Partial Friend Class XpcTargetForm
 	''' Protocol, Target and Scopes are assigned only here, so every button handler depends on Load
 	''' having run.
 	''' </summary>
-	Private Sub vb7_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+	Private Sub XpcTargetForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Dim tmp As Object
 		Protocol = New XPCAPICOMLib.xPCProtocol
 		Target = New XPCAPICOMLib.xPCTarget
@@ -106,7 +106,7 @@ Partial Friend Class XpcTargetForm
 	Private Sub Form_Terminate_Renamed()
         Protocol.Close()
     End Sub
-	Private Sub vb7_Closed(ByVal eventSender As Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Closed
+	Private Sub XpcTargetForm_Closed(ByVal eventSender As Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Closed
 		Protocol.Close()
 	End Sub
 End Class
