@@ -2,9 +2,9 @@ Partial Friend Class XpcTargetForm
 	'Form は、コンポーネント一覧をクリーンアップするために dispose をオーバーライドします。
 	Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
 		If Disposing Then
-			If Not Me.SubMainCalled Then
-				Form_Terminate_Renamed()
-				Me.SubMainCalled = True
+			If Not Me.Terminated Then
+				Form_Terminate()
+				Me.Terminated = True
 			End If
 			If Not components Is Nothing Then
 				components.Dispose()

@@ -23,7 +23,7 @@ Partial Friend Class XpcTargetForm
 	End Sub
 	Private Shared m_vb6FormDefInstance As XpcTargetForm
 	Private Shared m_InitializingDefInstance As Boolean
-	Private SubMainCalled As Boolean
+	Private Terminated As Boolean
 	<System.STAThread()> Public Shared Sub Main()
 		System.Windows.Forms.Application.Run(New XpcTargetForm)
 	End Sub
@@ -101,9 +101,9 @@ Partial Friend Class XpcTargetForm
 	End Sub
 	
 	''' <summary>
-	''' Dispose calls this at most once, guarded by SubMainCalled.
+	''' Dispose calls this at most once, guarded by Terminated.
 	''' </summary>
-	Private Sub Form_Terminate_Renamed()
+	Private Sub Form_Terminate()
         Protocol.Close()
     End Sub
 	Private Sub XpcTargetForm_Closed(ByVal eventSender As Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Closed
