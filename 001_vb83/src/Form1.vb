@@ -110,17 +110,11 @@ Public Class Form1
     End Sub
 
     Private Sub HScrollBar1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HScrollBar1.ValueChanged
-        Dim gain(1) As Double
-
         ' Dividing by 20 reverses the slider scaling. For example, 50 shows as 2.5.
-        gain(0) = HScrollBar1.Value / 20
-        Label9.Text = gain(0)
+        Label9.Text = HScrollBar1.Value / 20
     End Sub
 
     Private Sub HScrollBar2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HScrollBar2.ValueChanged
-        Dim gain(1) As Double
-
-        gain(0) = HScrollBar2.Value / 20
-        Label10.Text = gain(0)
+        Label10.Text = HScrollBar2.Value / 20
     End Sub
 End Class
