@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Jobs 9 to 16: 002_Project1's window "vb7".
+' 002_Project1's window "vb7".
 Public Class Project1Tests
     <Fact> Public Sub StartConnects()
         Prepare(False)

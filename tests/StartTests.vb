@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Jobs 1, 9 and 17 from each program's own start: its window is made, loads and connects.
+' Each program's own start: its window is made, loads and connects.
 Public Class StartTests
     <Theory, InlineData("vb81.exe"), InlineData("Project1.exe"), InlineData("vb83.exe")>
     Public Sub ProgramStartsAndConnects(ByVal program As String)

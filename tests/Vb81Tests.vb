@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Jobs 1 to 8: 003_vb81's window "vb81".
+' 003_vb81's window "vb81".
 Public Class Vb81Tests
     <Fact> Public Sub StartShowsLoaderOrTheLoadedApplication()
         Prepare(False)

@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Jobs 17 to 25: 001_vb83's window "vb83".
+' 001_vb83's window "vb83".
 Public Class Vb83Tests
     Private Shared Function Shows(ByVal form As vb83.Form1) As Object()
         Return {form.Label2.Text, form.Label4.Text, form.Label6.Text, form.Label9.Text, form.HScrollBar1.Value, form.Label10.Text, form.HScrollBar2.Value}
